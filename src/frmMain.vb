@@ -1,4 +1,8 @@
 Public Class frmMain
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        loadDrives()
+    End Sub
+
     'This subroutine loads the system's drive letters into the forms controls that will be needed as the applicaiton runs
     Private Sub loadDrives()
         'Setup variables for function
