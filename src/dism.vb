@@ -198,8 +198,9 @@ Module dism
             ' argument. A path that itself contains a double quote would end the quoting early.
             .Arguments &= " /wimfile:"""
             .Arguments &= wimfile
+            .Arguments &= """"
             If index <> "" Then
-                .Arguments &= """ /index:"
+                .Arguments &= " /index:"
                 .Arguments &= index
             End If
         End With
