@@ -44,7 +44,8 @@ Module dism
 
     ''' <summary>
     ''' The first run lists the mounted images in the same format parse_MountedWimInfo expects, but
-    ''' reads it line by line straight from the stream.
+    ''' reads it line by line straight from the stream. The second run gets the details of one image,
+    ''' and the result is parse_IndexInfo of its output.
     ''' </summary>
     Public Function GetWimInfo(wimfile As String, index As Integer)
 
@@ -96,63 +97,9 @@ Module dism
                 End With
 
                 proc.Start()
-
-                ' Get the output
-                While proc.StandardOutput.EndOfStream() <> True
-                    Select Case builder(0)
-                        Case "I"c
-                    With GetWimInfo
-                        .index = builder(1)
-                    End With
-                        Case "N"c
-                    With GetWimInfo
-                        .name = builder(1)
-                    End With
-                        Case "D"c
-                    With GetWimInfo
-                        .description = builder(1)
-                    End With
-                        Case "S"c
-                    With GetWimInfo
-                        .size = builder(1)
-                    End With
-                        Case "A"c
-                    With GetWimInfo
-                        .architecture = builder(1)
-                    End With
-                        Case "H"c
-                    With GetWimInfo
-                        .hal = builder(1)
-                    End With
-                        Case "V"c
-                    With GetWimInfo
-                        .version = builder(1)
-                    End With
-                        Case "E"c
-                    With GetWimInfo
-                        .edition = builder(1)
-                    End With
-                        Case "P"c
-                    With GetWimInfo
-                        .productType = builder(1)
-                    End With
-                        Case "F"c
-                    With GetWimInfo
-                        .files = builder(1)
-                    End With
-                        Case "C"c
-                    With GetWimInfo
-                        .created = builder(1)
-                    End With
-                        Case "M"c
-                    With GetWimInfo
-                        .modified = builder(1)
-                    End With
-                    End Select
-
-                End While
                 proc.WaitForExit()
 
+                Return parse_IndexInfo(proc.StandardOutput.ReadToEnd())
     End Function
 
 
@@ -183,7 +130,7 @@ Module dism
     ''' The index is passed as a string. An empty string leaves out the /index switch, and any other
     ''' value is appended as it is.
     ''' </summary>
-    Private Function proc_get_WimInfo(wimfile As String, Optional index As String = "")
+    Public Function proc_get_WimInfo(wimfile As String, Optional index As String = "")
         Dim proc As New Process()
 
 
@@ -240,7 +187,7 @@ Module dism
         Return proc.StandardOutput.ReadToEnd()
     End Function
 
-    Private Function proc_Unmount_Wim(MountDir As String, commit As Boolean)
+    Public Function proc_Unmount_Wim(MountDir As String, commit As Boolean)
         Dim proc As New Process()
 
 
@@ -276,7 +223,7 @@ Module dism
     ''' /wimfile:"C:\img\install.wim" /index:1 /MountDir:"C:\mnt". /readonly is appended last only
     ''' when read_only is True.
     ''' </summary>
-    Private Function proc_Mount_Wim(wimfile As String, index As String, MountDir As String, Optional read_only As Boolean = False)
+    Public Function proc_Mount_Wim(wimfile As String, index As String, MountDir As String, Optional read_only As Boolean = False)
         Dim proc As New Process()
 
 
@@ -399,7 +346,7 @@ Module dism
     ''' Returns a List(Of WimInfo) when "Index :" appears at least once, otherwise the Integer 0,
     ''' exactly like parse_MountedWimInfo.
     ''' </summary>
-    Private Function parse_WimInfo(ByVal info As String)
+    Public Function parse_WimInfo(ByVal info As String)
         Dim imageIndex As Integer
         imageIndex = System.Text.RegularExpressions.Regex.Matches(info, "Index :").Count
 
