@@ -304,6 +304,29 @@ Module dism
     End Function
 
     ''' <summary>
+    ''' Runs a tool with the arguments that WADK_cmd builds, such as imagex.exe with AppendImage.
+    ''' </summary>
+    Public Function proc_WADK_cmd(FileName As String, Arguments As String)
+        Dim proc As New Process()
+
+
+        With proc.StartInfo
+            .RedirectStandardError = True
+            .RedirectStandardOutput = True
+            .UseShellExecute = False
+            .CreateNoWindow = True
+            .FileName = FileName
+            .Arguments = Arguments
+        End With
+
+        proc.Start()
+        proc.WaitForExit()
+
+
+        Return proc.StandardOutput.ReadToEnd()
+    End Function
+
+    ''' <summary>
     ''' Returns a List(Of MountedImage) when the text holds at least one "Image Index", otherwise
     ''' the Integer 0. The function has no declared type, so callers get an Object and must check
     ''' which of the two came back before using it.

@@ -64,6 +64,14 @@ Public Class frmMain
         logOutput(proc_Unmount_Wim(tbMountDir.Text, commit))
     End Sub
 
+    Private Sub btn_append_image_Click(sender As Object, e As EventArgs) Handles btn_append_image.Click
+        logOutput(proc_WADK_cmd("imagex.exe", AppendImage(Label6.Text, cmbdisk1.Text, tb_append_name.Text, tb_append_desc.Text, tb_append_config.Text, CheckBox1.Checked, CheckBox2.Checked, CheckBox3.Checked, CheckBox4.Checked)))
+    End Sub
+
+    Private Sub btn_capture_image_Click(sender As Object, e As EventArgs) Handles btn_capture_image.Click
+        logOutput(proc_WADK_cmd("dism.exe", "/Capture-Image" & CaptureImage(Label6.Text, cmbdisk2.Text, TextBox7.Text, TextBox6.Text, TextBox5.Text, ComboBox4.Text, CheckBox8.Checked, CheckBox7.Checked, CheckBox6.Checked, CheckBox5.Checked)))
+    End Sub
+
     'This subroutine loads the system's drive letters into the forms controls that will be needed as the applicaiton runs
     Private Sub loadDrives()
         'Setup variables for function
