@@ -686,6 +686,7 @@ Partial Class frmMain
         'OpenWIMDialog
         '
         Me.OpenWIMDialog.FileName = "install.wim"
+        Me.OpenWIMDialog.CheckFileExists = False
         Me.OpenWIMDialog.Filter = "Window Image Files|*.wim|All Files|*.*"
         '
         'MountFolderDialog

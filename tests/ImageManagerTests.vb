@@ -5,6 +5,7 @@ Public Class ImageManagerTests
         Using form As New frmMain
             form.Show()
             form.TabControler.SelectedTab = form.Index_Manager
+            Assert.False(form.OpenWIMDialog.CheckFileExists)
             form.tbWIMFile.Text = wim
             Assert.Equal(wim, form.Label6.Text)
             form.cmbdisk2.Text = NewFolder("x.txt", "y/z.txt")
