@@ -6,7 +6,8 @@ Module WADK_cmd
     Public Function AppendImage(ByVal ImageFile As String, ByVal CaptureDir As String, ByVal Name As String, Optional ByVal Description As String = Nothing, Optional ByVal ConfigFile As String = Nothing, Optional ByVal Bootable As Boolean = False, Optional ByVal CheckIntegrity As Boolean = False, Optional ByVal Verify As Boolean = False, Optional ByRef NoRpFix As Boolean = False)
         Dim WADKcom As String = ""
         WADKcom += " /Append "
-        WADKcom += """" + CaptureDir + """"
+        ' Trailing backslashes are doubled, so that a drive root such as "D:\" doesn't escape the closing quote.
+        WADKcom += """" + System.Text.RegularExpressions.Regex.Replace(CaptureDir, "(\\+)$", "$1$1") + """"
         WADKcom += " "
         WADKcom += """" + ImageFile + """"
         WADKcom += " "
@@ -45,7 +46,8 @@ Module WADK_cmd
         WADKcom += " /ImageFile:"
         WADKcom += """" + ImageFile + """"
         WADKcom += " /CaptureDir:"
-        WADKcom += """" + CaptureDir + """"
+        ' Trailing backslashes are doubled, so that a drive root such as "D:\" doesn't escape the closing quote.
+        WADKcom += """" + System.Text.RegularExpressions.Regex.Replace(CaptureDir, "(\\+)$", "$1$1") + """"
         WADKcom += " /Name:"
         WADKcom += """" + Name + """"
         If Description <> "" Then

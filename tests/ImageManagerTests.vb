@@ -2,6 +2,7 @@ Public Class ImageManagerTests
     <Fact>
     Public Sub CaptureMakesAWimOfTheFolder()
         Dim wim = IO.Path.Combine(NewFolder(), "captured.wim")
+        Dim rootWim = IO.Path.Combine(NewFolder(), "root.wim")
         Using form As New frmMain
             form.Show()
             form.TabControler.SelectedTab = form.Index_Manager
@@ -13,12 +14,18 @@ Public Class ImageManagerTests
             form.TextBox6.Text = "captured folder"
             form.ComboBox4.Text = "none"
             form.btn_capture_image.PerformClick()
+
+            'A folder whose path ends in a backslash, as a drive root's "D:\" does
+            form.tbWIMFile.Text = rootWim
+            form.cmbdisk2.Text = IO.Path.Combine(NewFolder("d\/r.txt"), "d\")
+            form.btn_capture_image.PerformClick()
         End Using
         Dim info = Wimlib("info", wim)
         Assert.Matches("Image Count:\s+1\n", info)
         Assert.Matches("Compression:\s+None\n", info)
         Assert.Matches("Name:\s+Captured\nDescription:\s+captured folder\n", info)
         Assert.Equal({"/", "/x.txt", "/y", "/y/z.txt"}, Wimlib("dir", wim, "1").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
+        Assert.Equal({"/", "/r.txt"}, Wimlib("dir", rootWim, "1").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
     End Sub
 
     <Fact>
@@ -33,11 +40,18 @@ Public Class ImageManagerTests
             form.tb_append_name.Text = "Appended"
             form.CheckBox1.Checked = True
             form.btn_append_image.PerformClick()
+
+            'A folder whose path ends in a backslash, as a drive root's "D:\" does
+            form.cmbdisk1.Text = IO.Path.Combine(NewFolder("d\/r.txt"), "d\")
+            form.tb_append_name.Text = "Root"
+            form.CheckBox1.Checked = False
+            form.btn_append_image.PerformClick()
         End Using
         Dim info = Wimlib("info", wim)
-        Assert.Matches("Image Count:\s+2\n", info)
+        Assert.Matches("Image Count:\s+3\n", info)
         Assert.Matches("Boot Index:\s+2\n", info)
         Assert.Matches("Index:\s+2\nName:\s+Appended\n", info)
+        Assert.Contains("/r.txt", Wimlib("dir", wim, "3"))
     End Sub
 
     <Fact>
