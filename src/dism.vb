@@ -33,7 +33,9 @@ Module dism
             MsgBox(builder)
         End While
         proc.WaitForExit()
-        Return proc.ExitCode
+        Dim exitCode As Integer = proc.ExitCode
+        proc.Close()
+        Return exitCode
     End Function
 
     Public Function GetMountedWimInfo()
@@ -97,15 +99,17 @@ Module dism
                 End With
 
                 proc.Start()
+                Dim output As String = proc.StandardOutput.ReadToEnd()
                 proc.WaitForExit()
+                proc.Close()
 
-                Return parse_IndexInfo(proc.StandardOutput.ReadToEnd())
+                Return parse_IndexInfo(output)
     End Function
 
 
     ''' <summary>
-    ''' All proc_ helpers wait for the tool to exit and then return its whole standard output as one
-    ''' string. Standard error is not part of the result.
+    ''' All proc_ helpers read the tool's whole standard output, wait for it to exit and then return
+    ''' that output as one string. Standard error is not part of the result.
     ''' </summary>
     Private Function proc_get_mountedWimInfo()
         Dim proc As New Process()
@@ -120,9 +124,11 @@ Module dism
             .Arguments = "/Get-MountedWimInfo"
         End With
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
         ' Get the output
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
 
     End Function
 
@@ -153,10 +159,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
 
     End Function
 
@@ -181,10 +189,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     Public Function proc_Unmount_Wim(MountDir As String, commit As Boolean)
@@ -212,10 +222,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     ''' <summary>
@@ -248,10 +260,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     ''' <summary>
@@ -274,10 +288,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     ''' <summary>
@@ -297,10 +313,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     ''' <summary>
@@ -320,10 +338,12 @@ Module dism
         End With
 
         proc.Start()
+        Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        proc.Close()
 
 
-        Return proc.StandardOutput.ReadToEnd()
+        Return output
     End Function
 
     ''' <summary>

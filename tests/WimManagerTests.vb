@@ -20,6 +20,12 @@ Public Class WimManagerTests
             Assert.Equal({"2", "Second", "second image", "2", "3"},
                          {form.tb_index_num.Text, form.tb_index_name.Text, form.tb_index_desc.Text, form.tb_index_dir.Text, form.tb_index_file.Text})
         End Using
+
+        'An image whose listing is larger than the pipe's buffer (64 KiB)
+        Dim big = IO.Path.Combine(NewFolder(), "big.wim")
+        Wimlib("capture", NewFolder("a.txt"), big, "Big", New String("x"c, 70000))
+        Assert.Equal(1, parse_WimInfo(proc_get_WimInfo(big)).Count)
+        Assert.Equal(70000, GetWimInfo(big, 1).description.Length)
     End Sub
 
     <Fact>
@@ -45,6 +51,19 @@ Public Class WimManagerTests
         Dim files = Wimlib("dir", wim, "1")
         Assert.Contains("/kept.txt", files)
         Assert.DoesNotContain("/dropped.txt", files)
+
+        'Mounts whose listing is larger than the pipe's buffer (64 KiB): ten, each of a WIM in a folder some 3,500 characters long
+        Dim deep = IO.Path.Combine(NewFolder(), String.Join("/", Enumerable.Repeat(New String("d"c, 250), 14)))
+        IO.Directory.CreateDirectory(deep)
+        IO.File.Copy(wim, IO.Path.Combine(deep, "deep.wim"))
+        For i = 1 To 10
+            IO.Directory.CreateDirectory(IO.Path.Combine(deep, i))
+            proc_Mount_Wim(IO.Path.Combine(deep, "deep.wim"), "1", IO.Path.Combine(deep, i), True)
+        Next
+        Assert.Equal(10, GetMountedWimInfo().Count)
+        For i = 1 To 10
+            proc_Unmount_Wim(IO.Path.Combine(deep, i), False)
+        Next
     End Sub
 
     <Fact>
