@@ -124,10 +124,10 @@ Module dism
             .Arguments = "/Get-MountedWimInfo"
         End With
         proc.Start()
+        ' Get the output
         Dim output As String = proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
         proc.Close()
-        ' Get the output
         Return output
 
     End Function
