@@ -352,10 +352,7 @@ Module dism
     ''' which of the two came back before using it.
     ''' </summary>
     Private Function parse_MountedWimInfo(ByVal info As String)
-        Dim imageIndex As Integer
-        imageIndex = System.Text.RegularExpressions.Regex.Matches(info, "Image Index").Count
-
-        If imageIndex > 0 Then
+        If System.Text.RegularExpressions.Regex.Matches(info, "Image Index").Count > 0 Then
             Dim allInfo As New List(Of MountedImage)
             Dim f As New System.IO.StringReader(info)
             While f.Peek <> -1
@@ -390,10 +387,7 @@ Module dism
     ''' exactly like parse_MountedWimInfo.
     ''' </summary>
     Public Function parse_WimInfo(ByVal info As String)
-        Dim imageIndex As Integer
-        imageIndex = System.Text.RegularExpressions.Regex.Matches(info, "Index :").Count
-
-        If imageIndex > 0 Then
+        If System.Text.RegularExpressions.Regex.Matches(info, "Index :").Count > 0 Then
             Dim allInfo As New List(Of WimInfo)
             Dim f As New System.IO.StringReader(info)
             While f.Peek <> -1
