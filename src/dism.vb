@@ -52,7 +52,7 @@ Module dism
     Public Function GetWimInfo(wimfile As String, index As Integer)
 
 
-        Dim builder As String = ""
+        Dim line As String = ""
         Dim allInfo As New List(Of MountedImage)
         Dim proc As New Process()
 
@@ -68,10 +68,10 @@ Module dism
                 proc.Start()
                 ' Get the output
                 While proc.StandardOutput.EndOfStream() <> True
-                    builder = proc.StandardOutput.ReadLine()
-                    If InStr(builder, "Mount Dir") Then
+                    line = proc.StandardOutput.ReadLine()
+                    If InStr(line, "Mount Dir") Then
                         Dim i As New MountedImage
-                        i.MountedDir = Split(builder, " : ")(1)
+                        i.MountedDir = Split(line, " : ")(1)
                         ' Each ReadLine here consumes the next line of output. The five lines must
                         ' come in this order or fields are assigned to the wrong properties.
                         i.ImageFile = Split(proc.StandardOutput.ReadLine(), " : ")(1)
